@@ -1,0 +1,55 @@
+Imports System.Data.Odbc
+
+Public Class ventas
+
+    Private Sub Ventas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+        total.Text = "$ 0.00"
+        utilidad.Text = "$ 0.00"
+
+    End Sub
+    ''' <summary>
+    ''' Lists the salidas rows whose fecha lies between the two picked dates, then fills the sales
+    ''' and utilidad labels.
+    ''' </summary>
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        Using conn As OdbcConnection = ConnectionHelper.OpenConnection()
+
+            Dim query As OdbcCommand
+            Dim fp1 = CDate(fperiodo1.Text)
+            ' Both bounds are sent as MM/dd/yyyy text, not as dates.
+            Dim fr1 = fp1.ToString("MM/dd/yyyy")
+            Dim fp2 = CDate(fperiodo2.Text)
+            Dim fr2 = fp2.ToString("MM/dd/yyyy")
+
+
+            query = New OdbcCommand("SELECT fecha, hora, usuario, nnota, clave, nombre, familia, costo, cantidad, precio, total from salidas WHERE fecha between ? and ?", conn)
+            ' ODBC binds the ? markers by position, so these values must stay in this order.
+            query.Parameters.AddWithValue("@fr1", fr1)
+            query.Parameters.AddWithValue("@fr2", fr2)
+            Dim dr22 As OdbcDataReader = query.ExecuteReader()
+            Dim table22 As New DataTable()
+
+            table22.Load(dr22)
+            gridVentas.DataSource = table22
+            ' With no rows, the totals query is skipped and the labels keep their previous text.
+            If table22.Rows.Count > 0 Then
+                Dim query2 As OdbcCommand
+                Dim dr232 As OdbcDataReader
+                Dim table232 As DataTable
+                ' utilidad is the sum of costo times cantidad; for example, costo 2.50 with
+                ' cantidad 4 adds 10.00.
+                query2 = New OdbcCommand("SELECT sum(total) as tt, sum(costo*cantidad) as utilidad from salidas WHERE fecha between ? and ?", conn)
+                query2.Parameters.AddWithValue("@fr1", fr1)
+                query2.Parameters.AddWithValue("@fr2", fr2)
+                dr232 = query2.ExecuteReader
+
+                table232 = New DataTable
+                table232.Load(dr232)
+
+                total.Text = "$" & Math.Round(table232.Rows(0).Item("tt"), 2)
+                utilidad.Text = "$" & Math.Round(table232.Rows(0).Item("utilidad"), 2)
+            End If
+        End Using
+    End Sub
+End Class
