@@ -36,6 +36,7 @@ Partial Class inventario
         Me.Label4 = New System.Windows.Forms.Label()
         Me.valorInventario = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
+        Me.Button6 = New System.Windows.Forms.Button()
         Me.Button5 = New System.Windows.Forms.Button()
         Me.Button4 = New System.Windows.Forms.Button()
         Me.Button3 = New System.Windows.Forms.Button()
@@ -60,6 +61,7 @@ Partial Class inventario
         Me.Panel1.Controls.Add(Me.Label4)
         Me.Panel1.Controls.Add(Me.valorInventario)
         Me.Panel1.Controls.Add(Me.Label2)
+        Me.Panel1.Controls.Add(Me.Button6)
         Me.Panel1.Controls.Add(Me.Button5)
         Me.Panel1.Controls.Add(Me.Button4)
         Me.Panel1.Controls.Add(Me.Button3)
@@ -173,6 +175,20 @@ Partial Class inventario
         Me.Label2.Size = New System.Drawing.Size(139, 17)
         Me.Label2.TabIndex = 6
         Me.Label2.Text = "Valor del Inventario:"
+        '
+        'Button6
+        '
+        Me.Button6.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Button6.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button6.Image = My.Resources.Resources._104853_excel_icon
+        Me.Button6.ImageAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.Button6.Location = New System.Drawing.Point(419, 20)
+        Me.Button6.Name = "Button6"
+        Me.Button6.Size = New System.Drawing.Size(62, 38)
+        Me.Button6.TabIndex = 15
+        Me.Button6.Text = "Excel"
+        Me.Button6.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        Me.Button6.UseVisualStyleBackColor = True
         '
         'Button5
         '
@@ -318,6 +334,7 @@ Partial Class inventario
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents valorInventario As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Button6 As System.Windows.Forms.Button
     Friend WithEvents Button5 As System.Windows.Forms.Button
     Friend WithEvents Button4 As System.Windows.Forms.Button
     Friend WithEvents Button3 As System.Windows.Forms.Button

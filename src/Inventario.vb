@@ -175,7 +175,7 @@ Public Class inventario
 
         If renglonActual <= 0 Then MessageBox.Show("No hay registros que exportar", "¡Atención!", MessageBoxButtons.OK, MessageBoxIcon.Warning)  'Si no hay renglones que procesar mostramos advertencia  
 
-        For i = 0 To columnTotales + columnTotalesIncremento
+        For i = 0 To columnTotales + columnTotalesIncremento - 1
             If ElGrid.Columns(i).Visible = True Then
                 lahoja.Cells(1, i + 1) = ElGrid.Columns(i).Name.ToString
             Else
@@ -214,7 +214,7 @@ Public Class inventario
         Return True
     End Function 'GridAExcel
 
-    Private Sub Button6_Click(sender As Object, e As EventArgs)
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
         GridAExcel(gridInventario)
     End Sub
 

@@ -283,7 +283,7 @@ Public Class cobrar
                 Dim com As Object = tabla2.Rows(0).Item("comentario").ToString
                 Dim subt As Object = tabla2.Rows(tabla2.Rows.Count - i).Item("subtotal").ToString
                 Dim fami As Object = "Producto temporal"
-                Dim cost As Object = tabla2.Rows(tabla2.Rows.Count - i).Item("precio").ToString
+                Dim cost As Object = prod.Rows(0).Item("costo").ToString
                 Dim te As DateTime = DateTime.Now
                 Dim t As String = te.ToShortTimeString
                 Dim cmd2 As OdbcCommand = New OdbcCommand("insert into salidas(cambio, pago, Hora, fecha, usuario, nnota, clave, nombre, familia, precio, total, costo, cantidad, tventa, subtotal, caja) values(" & Val(Me.miCambio.Text) & ", " & Val(Me.paga.Text) & ", '" & t & "', '" & fec & "', 'Administrador', " & numnota & " , ?, ?, '" & Trim(fami) & "', " & prec & ", " & tot & ", " & cost & ", " & can & ", 'Efectivo', " & subt & ", ?)", cnx)

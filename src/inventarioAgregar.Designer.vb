@@ -37,6 +37,7 @@ Partial Class inventarioAgregar
         Me.ckbExistencia = New System.Windows.Forms.CheckBox()
         Me.Label8 = New System.Windows.Forms.Label()
         Me.familia = New System.Windows.Forms.ComboBox()
+        Me.busca = New System.Windows.Forms.Button()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.aceptar = New System.Windows.Forms.Button()
         Me.Panel1 = New System.Windows.Forms.Panel()
@@ -210,6 +211,16 @@ Partial Class inventarioAgregar
         Me.familia.Size = New System.Drawing.Size(231, 21)
         Me.familia.TabIndex = 15
         '
+        'busca
+        '
+        Me.busca.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.busca.Location = New System.Drawing.Point(249, 121)
+        Me.busca.Name = "busca"
+        Me.busca.Size = New System.Drawing.Size(35, 23)
+        Me.busca.TabIndex = 16
+        Me.busca.Text = "..."
+        Me.busca.UseVisualStyleBackColor = True
+        '
         'Button1
         '
         Me.Button1.Cursor = System.Windows.Forms.Cursors.Hand
@@ -265,6 +276,7 @@ Partial Class inventarioAgregar
         Me.Controls.Add(Me.Panel1)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.familia)
+        Me.Controls.Add(Me.busca)
         Me.Controls.Add(Me.aceptar)
         Me.Controls.Add(Me.Panel3)
         Me.Controls.Add(Me.precio)
@@ -308,6 +320,7 @@ Partial Class inventarioAgregar
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents aceptar As System.Windows.Forms.Button
     Friend WithEvents familia As System.Windows.Forms.ComboBox
+    Friend WithEvents busca As System.Windows.Forms.Button
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents Label2 As System.Windows.Forms.Label

@@ -189,7 +189,7 @@ Public Class inventarioAgregar
 
     End Sub
 
-    Private Sub busca_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub busca_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles busca.Click
 
         Me.Opacity = 0
         departamentoAsigna.ShowDialog()

@@ -1,0 +1,11 @@
+#!/bin/bash
+# Makes the stand-in for blk.fdb (see env.sh) beside the program whose folder is $1: a PostgreSQL
+# database named as ConnectionHelper.OpenConnection names it, "<folder>\blk.fdb", with the tables
+# and first rows of src/blk.sql. A database that is there already is left as it is.
+set -e
+. "$(dirname "$0")/env.sh"
+nombre="$1\\blk.fdb"
+if [ -z "$(psql -d postgres -Atc "select 1 from pg_database where datname = left('${nombre//\'/\'\'}', 63)")" ]; then
+    createdb "$nombre"
+    psql -q -v ON_ERROR_STOP=1 -d "$nombre" -f "$stubs/../src/blk.sql"
+fi
