@@ -14,7 +14,7 @@ Public Class buscar
             Dim datos As New DataTable
             datos.Load(dataR)
             gridBuscar.DataSource = datos
-            gridBuscar.Columns("CLAVE").Visible = False
+            gridBuscar.Columns("clave").Visible = False
             gridBuscar.Focus()
             nombre.Focus()
             ' If any styled column is missing, the remaining styling is skipped and the grid still

@@ -16,7 +16,7 @@ Module Pantalla
 
     Private ancla As Control
     Private WithEvents reloj As System.Windows.Forms.Timer
-    Private ReadOnly respuestas As New Queue(Of KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form)))
+    Private ReadOnly respuestas As New List(Of KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form)))
     Private pendiente As Form
 
     ''' <summary>
@@ -36,9 +36,10 @@ Module Pantalla
                 End Try
             End Sub))
         If Not hecho.AsyncWaitHandle.WaitOne(TimeSpan.FromSeconds(60)) Then
-            ' A dialog that nothing answers: close every form so that the steps end.
-            ancla.BeginInvoke(New MethodInvoker(Sub() CerrarTodo()))
-            hecho.AsyncWaitHandle.WaitOne()
+            ' A dialog that nothing answers: close the forms until the steps end.
+            Do
+                ancla.BeginInvoke(New MethodInvoker(AddressOf CerrarTodo))
+            Loop Until hecho.AsyncWaitHandle.WaitOne(1000)
             Throw New TimeoutException("A dialog was left unanswered")
         End If
         If fallo IsNot Nothing Then fallo.Throw()
@@ -47,13 +48,13 @@ Module Pantalla
 
     ''' <summary>Answers the next form of type T that shows.</summary>
     Public Sub Responder(Of T As Form)(accion As Action(Of T))
-        respuestas.Enqueue(New KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form))(
+        respuestas.Add(New KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form))(
             Function(f) TypeOf f Is T, Sub(f) accion(DirectCast(f, T))))
     End Sub
 
     ''' <summary>Answers the next message box with the button of that text, keeping its message.</summary>
     Public Sub Mensaje(boton As String)
-        respuestas.Enqueue(New KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form))(
+        respuestas.Add(New KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form))(
             Function(f) f.GetType().Name = "MessageBoxForm",
             Sub(f)
                 Mensajes.Add(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
@@ -72,10 +73,11 @@ Module Pantalla
     End Function
 
     Private Sub reloj_Tick(sender As Object, e As EventArgs) Handles reloj.Tick
-        If respuestas.Count = 0 Then Return
         For Each f As Form In Application.OpenForms
-            If f.Visible AndAlso f IsNot pendiente AndAlso respuestas.Peek().Key(f) Then
-                Dim accion = respuestas.Dequeue().Value
+            Dim respuesta = respuestas.FirstOrDefault(Function(r) r.Key(f))
+            If f.Visible AndAlso f IsNot pendiente AndAlso respuesta.Key IsNot Nothing Then
+                respuestas.Remove(respuesta)
+                Dim accion = respuesta.Value
                 pendiente = f
                 ' Run after this tick, so that the timer goes on answering the dialogs it opens.
                 ancla.BeginInvoke(New MethodInvoker(
@@ -100,6 +102,8 @@ Module Pantalla
         Dim listo As New ManualResetEvent(False)
         Dim hilo As New Thread(
             Sub()
+                ' A fault in a handler fails the test instead of opening the runtime's error dialog.
+                Application.SetUnhandledExceptionMode(UnhandledExceptionMode.ThrowException)
                 ancla = New Control
                 ancla.CreateControl()
                 reloj = New System.Windows.Forms.Timer With {.Interval = 50, .Enabled = True}
