@@ -5,7 +5,7 @@
 set -e
 . "$(dirname "$0")/env.sh"
 nombre="$1\\blk.fdb"
-if [ -z "$(psql -d postgres -Atc "select 1 from pg_database where datname = left('${nombre//\'/\'\'}', 63)")" ]; then
+if ! psql -d "$nombre" -c "" >/dev/null 2>&1; then
     createdb "$nombre"
     psql -q -v ON_ERROR_STOP=1 -d "$nombre" -f "$stubs/../src/blk.sql"
 fi

@@ -2,16 +2,6 @@ Public Class CajaTests
 
     Private Const SinExistencias = "No existe inventario suficiente para concretar la venta"
 
-    ''' <summary>Types the code in the till and answers the quantity dialog with this quantity.</summary>
-    Private Shared Sub Agregar(clave As String, cuantos As Decimal)
-        Responder(Of cantidad)(Sub(f)
-                                   f.cuantos.Value = cuantos
-                                   f.Button1.PerformClick()
-                               End Sub)
-        Programa.Forms.laCaja.clave.Text = clave
-        Programa.Forms.laCaja.Button1.PerformClick()
-    End Sub
-
     ''' <summary>Picks the product in buscar, by its button or by a double-click, and answers cantBuscar.</summary>
     Private Shared Sub AgregarBuscando(clave As String, cuantos As Decimal, dobleClic As Boolean)
         Responder(Of buscar)(Sub(f)
@@ -151,7 +141,7 @@ Public Class CajaTests
         EnUi(Sub()
                  Producto("750", "Refresco", 6, 10, 5)
                  Producto("100", "Pan", 2, 4, 10)
-                 Ejecuta("insert into salidas(nnota, fecha, clave, total) values (41, '12/01/2026', '750', 10)")
+                 Ejecuta("insert into salidas(nnota, fecha, clave, total) values (?, ?, ?, ?)", 41, "12/01/2026", "750", 10)
                  Dim caja = Programa.Forms.laCaja
                  caja.Show()
                  Agregar("750", 2)

@@ -154,6 +154,16 @@ Module Pantalla
     End Sub
 
     Public Sub Producto(clave As String, descripcion As String, costo As Decimal, precio As Decimal, existencias As Decimal)
-        Ejecuta("insert into productos(inventario, clave, descripcion, departamento, costo, precio, existencias) values ('si', ?, ?, '', ?, ?, ?)", clave, descripcion, costo, precio, existencias)
+        Ejecuta("insert into productos(inventario, clave, descripcion, departamento, costo, precio, existencias) values (?, ?, ?, ?, ?, ?, ?)", "si", clave, descripcion, "", costo, precio, existencias)
+    End Sub
+
+    ''' <summary>Types the code in the till and answers the quantity dialog with this quantity.</summary>
+    Public Sub Agregar(clave As String, cuantos As Decimal)
+        Responder(Of cantidad)(Sub(f)
+                                   f.cuantos.Value = cuantos
+                                   f.Button1.PerformClick()
+                               End Sub)
+        Programa.Forms.laCaja.clave.Text = clave
+        Programa.Forms.laCaja.Button1.PerformClick()
     End Sub
 End Module

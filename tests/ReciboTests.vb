@@ -13,12 +13,7 @@ Public Class ReciboTests
         Next
         Programa.Forms.laCaja.Show()
         For Each compra In lineas
-            Responder(Of cantidad)(Sub(f)
-                                       f.cuantos.Value = compra.Value
-                                       f.Button1.PerformClick()
-                                   End Sub)
-            Programa.Forms.laCaja.clave.Text = compra.Key
-            Programa.Forms.laCaja.Button1.PerformClick()
+            Agregar(compra.Key, compra.Value)
         Next
         Responder(Of cobrar)(Sub(f) f.Button1.PerformClick())
         Mensaje("Yes")

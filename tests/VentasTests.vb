@@ -4,7 +4,7 @@ Public Class VentasTests
     Public Sub Ventas_entre_dos_fechas_con_su_total_y_utilidad()
         EnUi(Sub()
                  For Each venta In {({"11/30/2026", "100"}), ({"12/01/2026", "10"}), ({"12/05/2026", "20"}), ({"12/10/2026", "30"}), ({"12/11/2026", "100"})}
-                     Ejecuta("insert into salidas(nnota, fecha, clave, nombre, costo, cantidad, precio, total) values (1, ?, '750', 'Refresco', 2, 3, 10, ?)", venta(0), venta(1))
+                     Ejecuta("insert into salidas(nnota, fecha, clave, nombre, costo, cantidad, precio, total) values (?, ?, ?, ?, ?, ?, ?, ?)", 1, venta(0), "750", "Refresco", 2, 3, 10, venta(1))
                  Next
                  Dim pantalla = Programa.Forms.ventas
                  pantalla.Show()
