@@ -20,8 +20,8 @@ Module Pantalla
     Private pendiente As Form
 
     ''' <summary>
-    ''' Runs the steps on the UI thread from a clean state: no open forms, empty tables, the first
-    ''' negocio and config rows as the schema makes them.
+    ''' Runs the steps on the UI thread from a clean state: no open forms, empty tables, and
+    ''' negocio's printer, copies and width and config's port as the schema makes them.
     ''' </summary>
     Public Sub EnUi(pasos As Action)
         If ancla Is Nothing Then Arrancar()
