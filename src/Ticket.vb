@@ -14,7 +14,7 @@ Public Class Ticket
     Private ReadOnly totales As New List(Of String)
     Private ReadOnly pie As New List(Of String)
 
-    ' Widths of the quantity and amount columns; the description takes the rest of the line.
+    ' Widths of the quantity and amount columns; the description's is max_descripcion.
     Private Const anchoCantidad As Integer = 8
     Private Const anchoImporte As Integer = 10
 
@@ -30,7 +30,7 @@ Public Class Ticket
     ''' A description wider than its column goes on under itself, in the same column.
     ''' </summary>
     Public Sub AnadirElemento(ByVal cantidad As String, ByVal descripcion As String, ByVal importe As String)
-        Dim anchoDescripcion As Integer = Math.Max(1, CInt(ancho) - anchoCantidad - anchoImporte - 2)
+        Dim anchoDescripcion As Integer = Math.Max(1, CInt(max_descripcion))
         Dim resto As String = descripcion
         elementos.Add(cantidad.PadLeft(anchoCantidad) & " " & Corta(resto, anchoDescripcion).PadRight(anchoDescripcion) & " " & importe.PadLeft(anchoImporte))
         While resto.Length > 0

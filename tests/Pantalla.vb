@@ -21,7 +21,7 @@ Module Pantalla
 
     ''' <summary>
     ''' Runs the steps on the UI thread from a clean state: no open forms, empty tables, and
-    ''' negocio's printer, copies and width and config's port as the schema makes them.
+    ''' negocio's printer, copies and widths and config's port as the schema makes them.
     ''' </summary>
     Public Sub EnUi(pasos As Action)
         If ancla Is Nothing Then Arrancar()
@@ -129,7 +129,7 @@ Module Pantalla
         For Each tabla In {"productos", "ventatemporal", "salidas", "departamentos"}
             Ejecuta("delete from " & tabla)
         Next
-        Ejecuta("update negocio set impresora = ?, no_ticket = ?, ancho = ?", "- No imprimir ticket -", 1, 40)
+        Ejecuta("update negocio set impresora = ?, no_ticket = ?, ancho = ?, max_descripcion = ?", "- No imprimir ticket -", 1, 40, 20)
         Ejecuta("update config set puerto = ?", "COM1")
     End Sub
 

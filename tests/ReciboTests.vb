@@ -42,7 +42,7 @@ Public Class ReciboTests
         EnUi(Sub()
                  Producto("750", "Refresco de cola familiar", 6, 10, 5)
                  Producto("100", "Pan", 2, 4, 10)
-                 Ejecuta("update negocio set impresora = ?, no_ticket = ?, ancho = ?", "tickets", 2, 48)
+                 Ejecuta("update negocio set impresora = ?, no_ticket = ?, max_descripcion = ?", "tickets", 2, 12)
                  Programa.Forms.configuracion.truncar.Checked = False
                  CobrarImprimiendo(Linea("750", 2), Linea("100", 3))
 
@@ -52,7 +52,7 @@ Public Class ReciboTests
                  For Each texto In textos
                      Assert.Contains("MI TIENDA", texto)
                      Assert.Contains("Ticket #1", texto)
-                     Assert.Matches("2\.00 +Refresco de cola familiar +20\.00", texto)
+                     Assert.Matches("2\.00 +Refresco de +20\.00\r?\n +cola familia\r?\n +r\r?\n", texto)
                      Assert.Matches("3\.00 +Pan +12\.00", texto)
                      Assert.Matches("TOTAL +\$32\.00", texto)
                      Assert.Contains("Gracias por su compra", texto)
