@@ -8,15 +8,25 @@ Public Class buscar
         ' Opacity is capped at 1, so 100 means fully opaque.
         Me.Opacity = 100
         nombre.Text = ""
+        nombre_TextChanged(sender, e)
+        gridBuscar.Focus()
+        nombre.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' Lists the products whose description holds the typed text, in any case; empty text lists
+    ''' them all.
+    ''' </summary>
+    Private Sub nombre_TextChanged(sender As Object, e As EventArgs) Handles nombre.TextChanged
         Using cn As OdbcConnection = ConnectionHelper.OpenConnection()
             Dim cmdReader As New OdbcCommand("Select clave, trim(descripcion) as descripcion, precio, existencias from productos", cn)
+            cmdReader.CommandText &= " where UPPER(descripcion) like ?"
+            cmdReader.Parameters.AddWithValue("@patron", "%" & nombre.Text.ToUpper & "%")
             Dim dataR As OdbcDataReader = cmdReader.ExecuteReader()
             Dim datos As New DataTable
             datos.Load(dataR)
             gridBuscar.DataSource = datos
             gridBuscar.Columns("clave").Visible = False
-            gridBuscar.Focus()
-            nombre.Focus()
             ' If any styled column is missing, the remaining styling is skipped and the grid still
             ' shows.
             Try

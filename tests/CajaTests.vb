@@ -2,9 +2,15 @@ Public Class CajaTests
 
     Private Const SinExistencias = "No existe inventario suficiente para concretar la venta"
 
-    ''' <summary>Picks the product in buscar, by its button or by a double-click, and answers cantBuscar.</summary>
-    Private Shared Sub AgregarBuscando(clave As String, cuantos As Decimal, dobleClic As Boolean)
+    ''' <summary>
+    ''' Types escrito in buscar's name box, picks the product by its button or by a double-click and
+    ''' answers cantBuscar; gives the codes that buscar listed, sorted.
+    ''' </summary>
+    Private Shared Function AgregarBuscando(clave As String, cuantos As Decimal, dobleClic As Boolean, Optional escrito As String = "") As List(Of String)
+        Dim listados As New List(Of String)
         Responder(Of buscar)(Sub(f)
+                                 f.nombre.Text = escrito
+                                 listados.AddRange(f.gridBuscar.Rows.Cast(Of DataGridViewRow).Select(Function(r) Trim(r.Cells("clave").Value)).OrderBy(Function(c) c))
                                  Dim fila = f.gridBuscar.Rows.Cast(Of DataGridViewRow).First(Function(r) Trim(r.Cells("clave").Value) = clave)
                                  f.gridBuscar.CurrentCell = fila.Cells("descripcion")
                                  If dobleClic Then
@@ -18,7 +24,8 @@ Public Class CajaTests
                                      f.Button1.PerformClick()
                                  End Sub)
         Programa.Forms.laCaja.Button3.PerformClick()
-    End Sub
+        Return listados
+    End Function
 
     Private Shared Function Lineas() As DataTable
         Return Consulta("select trim(clave) as clave, cantidad, total from ventatemporal order by ordenar")
@@ -62,13 +69,14 @@ Public Class CajaTests
     End Sub
 
     <Fact>
-    Public Sub Busqueda_agrega_por_boton_y_por_doble_clic()
+    Public Sub Busqueda_filtra_por_nombre_y_agrega_por_boton_y_por_doble_clic()
         EnUi(Sub()
                  Producto("750", "Refresco", 6, 10, 5)
-                 Producto("100", "Pan", 2, 4, 10)
+                 Producto("100", "Pan blanco", 2, 4, 10)
+                 Producto("101", "Pan dulce", 3, 5, 10)
                  Programa.Forms.laCaja.Show()
-                 AgregarBuscando("100", 2, False)
-                 AgregarBuscando("100", 1, True)
+                 Assert.Equal({"100", "101", "750"}, AgregarBuscando("100", 2, False))
+                 Assert.Equal({"100", "101"}, AgregarBuscando("100", 1, True, "pA"))
                  Dim ticket = Lineas()
                  Assert.Single(ticket.Rows)
                  Assert.Equal(3D, CDec(ticket.Rows(0)("cantidad")))
