@@ -89,7 +89,7 @@ Partial Class inventario
         '
         Me.Label6.AutoSize = True
         Me.Label6.Font = New System.Drawing.Font("Century Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label6.ForeColor = System.Drawing.Color.Transparent
+        Me.Label6.ForeColor = System.Drawing.Color.White
         Me.Label6.Location = New System.Drawing.Point(130, 75)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(113, 17)
@@ -157,7 +157,7 @@ Partial Class inventario
         '
         Me.valorInventario.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.valorInventario.Font = New System.Drawing.Font("Century Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.valorInventario.ForeColor = System.Drawing.Color.Transparent
+        Me.valorInventario.ForeColor = System.Drawing.Color.White
         Me.valorInventario.Location = New System.Drawing.Point(772, 102)
         Me.valorInventario.Name = "valorInventario"
         Me.valorInventario.Size = New System.Drawing.Size(109, 17)
@@ -169,7 +169,7 @@ Partial Class inventario
         Me.Label2.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Label2.AutoSize = True
         Me.Label2.Font = New System.Drawing.Font("Century Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label2.ForeColor = System.Drawing.Color.Transparent
+        Me.Label2.ForeColor = System.Drawing.Color.White
         Me.Label2.Location = New System.Drawing.Point(631, 103)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(139, 17)
@@ -178,6 +178,7 @@ Partial Class inventario
         '
         'Button6
         '
+        Me.Button6.BackColor = System.Drawing.SystemColors.Control
         Me.Button6.Cursor = System.Windows.Forms.Cursors.Hand
         Me.Button6.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button6.Image = My.Resources.Resources._104853_excel_icon
@@ -192,6 +193,7 @@ Partial Class inventario
         '
         'Button5
         '
+        Me.Button5.BackColor = System.Drawing.SystemColors.Control
         Me.Button5.Cursor = System.Windows.Forms.Cursors.Hand
         Me.Button5.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button5.Image = My.Resources.Resources._211781_more_icon
@@ -206,6 +208,7 @@ Partial Class inventario
         '
         'Button4
         '
+        Me.Button4.BackColor = System.Drawing.SystemColors.Control
         Me.Button4.Cursor = System.Windows.Forms.Cursors.Hand
         Me.Button4.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button4.Image = My.Resources.Resources._2205218_folder_document_file_organize_icon
@@ -220,6 +223,7 @@ Partial Class inventario
         '
         'Button3
         '
+        Me.Button3.BackColor = System.Drawing.SystemColors.Control
         Me.Button3.Cursor = System.Windows.Forms.Cursors.Hand
         Me.Button3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button3.Image = My.Resources.Resources._4115236_delete_min_minus_icon
@@ -234,6 +238,7 @@ Partial Class inventario
         '
         'Button2
         '
+        Me.Button2.BackColor = System.Drawing.SystemColors.Control
         Me.Button2.Cursor = System.Windows.Forms.Cursors.Hand
         Me.Button2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button2.Image = My.Resources.Resources._352547_edit_mode_icon
@@ -248,6 +253,7 @@ Partial Class inventario
         '
         'Button1
         '
+        Me.Button1.BackColor = System.Drawing.SystemColors.Control
         Me.Button1.Cursor = System.Windows.Forms.Cursors.Hand
         Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button1.Image = My.Resources.Resources._134224_add_plus_new_icon
@@ -265,7 +271,7 @@ Partial Class inventario
         Me.Label1.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Label1.AutoSize = True
         Me.Label1.Font = New System.Drawing.Font("Century Gothic", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label1.ForeColor = System.Drawing.Color.Transparent
+        Me.Label1.ForeColor = System.Drawing.Color.White
         Me.Label1.Location = New System.Drawing.Point(753, 5)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(102, 23)

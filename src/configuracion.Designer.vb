@@ -77,7 +77,6 @@ Partial Class configuracion
         Me.max_descripcion.Name = "max_descripcion"
         Me.max_descripcion.Size = New System.Drawing.Size(80, 27)
         Me.max_descripcion.TabIndex = 3
-        Me.max_descripcion.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.max_descripcion.Value = New Decimal(New Integer() {20, 0, 0, 0})
         '
         'configuracion

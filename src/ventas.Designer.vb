@@ -81,7 +81,7 @@ Partial Class ventas
         Me.Label7.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Label7.AutoSize = True
         Me.Label7.Font = New System.Drawing.Font("Century Gothic", 10.25!)
-        Me.Label7.ForeColor = System.Drawing.Color.Transparent
+        Me.Label7.ForeColor = System.Drawing.Color.White
         Me.Label7.Location = New System.Drawing.Point(645, 94)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(32, 19)
@@ -93,7 +93,7 @@ Partial Class ventas
         Me.Label6.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Label6.AutoSize = True
         Me.Label6.Font = New System.Drawing.Font("Century Gothic", 10.25!)
-        Me.Label6.ForeColor = System.Drawing.Color.Transparent
+        Me.Label6.ForeColor = System.Drawing.Color.White
         Me.Label6.Location = New System.Drawing.Point(628, 60)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(49, 19)
@@ -125,7 +125,7 @@ Partial Class ventas
         'utilidad
         '
         Me.utilidad.Font = New System.Drawing.Font("Century Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.utilidad.ForeColor = System.Drawing.Color.Transparent
+        Me.utilidad.ForeColor = System.Drawing.Color.White
         Me.utilidad.Location = New System.Drawing.Point(295, 100)
         Me.utilidad.Name = "utilidad"
         Me.utilidad.Size = New System.Drawing.Size(108, 19)
@@ -136,7 +136,7 @@ Partial Class ventas
         '
         Me.Label5.AutoSize = True
         Me.Label5.Font = New System.Drawing.Font("Century Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label5.ForeColor = System.Drawing.Color.Transparent
+        Me.Label5.ForeColor = System.Drawing.Color.White
         Me.Label5.Location = New System.Drawing.Point(229, 100)
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(65, 17)
@@ -147,7 +147,7 @@ Partial Class ventas
         '
         Me.Label4.AutoSize = True
         Me.Label4.Font = New System.Drawing.Font("Century Gothic", 10.25!)
-        Me.Label4.ForeColor = System.Drawing.Color.Transparent
+        Me.Label4.ForeColor = System.Drawing.Color.White
         Me.Label4.Location = New System.Drawing.Point(229, 76)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(64, 19)
@@ -179,7 +179,7 @@ Partial Class ventas
         'total
         '
         Me.total.Font = New System.Drawing.Font("Century Gothic", 12.25!)
-        Me.total.ForeColor = System.Drawing.Color.Transparent
+        Me.total.ForeColor = System.Drawing.Color.White
         Me.total.Location = New System.Drawing.Point(295, 74)
         Me.total.Name = "total"
         Me.total.Size = New System.Drawing.Size(108, 21)
@@ -189,6 +189,7 @@ Partial Class ventas
         'Button5
         '
         Me.Button5.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Button5.BackColor = System.Drawing.SystemColors.Control
         Me.Button5.Cursor = System.Windows.Forms.Cursors.Hand
         Me.Button5.Font = New System.Drawing.Font("Century Gothic", 10.25!)
         Me.Button5.Image = Global.blackPos.My.Resources.Resources._701173_business_512x512
@@ -205,7 +206,7 @@ Partial Class ventas
         '
         Me.Label1.AutoSize = True
         Me.Label1.Font = New System.Drawing.Font("Century Gothic", 12.25!)
-        Me.Label1.ForeColor = System.Drawing.Color.Transparent
+        Me.Label1.ForeColor = System.Drawing.Color.White
         Me.Label1.Location = New System.Drawing.Point(223, 12)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(142, 21)
