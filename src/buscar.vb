@@ -7,8 +7,12 @@ Public Class buscar
     Private Sub buscar_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Opacity is capped at 1, so 100 means fully opaque.
         Me.Opacity = 100
-        nombre.Text = ""
-        nombre_TextChanged(sender, e)
+        If nombre.Text = "" Then
+            nombre_TextChanged(sender, e)
+        Else
+            ' Clearing the last search lists every product through nombre_TextChanged.
+            nombre.Text = ""
+        End If
         gridBuscar.Focus()
         nombre.Focus()
     End Sub
