@@ -30,7 +30,11 @@ printf 'Out %s\nLabel 2\n' "$stubs/var/tickets" > /etc/cups/cups-pdf-tickets.con
 lpadmin -p tickets -v cups-pdf:/tickets -m lsb/usr/cups-pdf/CUPS-PDF_noopt.ppd -E 2>/dev/null
 
 if [ -z "${DISPLAY:-}" ]; then
-    Xvfb :99 -screen 0 1280x1024x24 >/dev/null 2>&1 &
+    # A second server started on a display that has one fails, and the program's connections to
+    # the first were seen to be reset now and then afterwards.
+    if [ ! -e /tmp/.X11-unix/X99 ]; then
+        Xvfb :99 -screen 0 1280x1024x24 >/dev/null 2>&1 &
+    fi
     export DISPLAY=:99
-    sleep 1
+    for i in $(seq 50); do [ -e /tmp/.X11-unix/X99 ] && break; sleep 0.2; done
 fi
