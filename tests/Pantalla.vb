@@ -100,20 +100,28 @@ Module Pantalla
         Assert.Equal(0, db.ExitCode)
 
         Dim listo As New ManualResetEvent(False)
+        Dim fallo As Exception = Nothing
         Dim hilo As New Thread(
             Sub()
-                ' A fault in a handler fails the test instead of opening the runtime's error dialog.
-                Application.SetUnhandledExceptionMode(UnhandledExceptionMode.ThrowException)
-                ancla = New Control
-                ancla.CreateControl()
-                reloj = New System.Windows.Forms.Timer With {.Interval = 50, .Enabled = True}
+                Try
+                    ' A fault in a handler fails the test instead of opening the runtime's error dialog.
+                    Application.SetUnhandledExceptionMode(UnhandledExceptionMode.ThrowException)
+                    ancla = New Control
+                    ancla.CreateControl()
+                    reloj = New System.Windows.Forms.Timer With {.Interval = 50, .Enabled = True}
+                Catch ex As Exception
+                    ' No display, say: the test fails rather than waiting for a thread that has ended.
+                    fallo = ex
+                    ancla = Nothing
+                End Try
                 listo.Set()
-                Application.Run()
+                If fallo Is Nothing Then Application.Run()
             End Sub)
         hilo.IsBackground = True
         hilo.SetApartmentState(ApartmentState.STA)
         hilo.Start()
         listo.WaitOne()
+        If fallo IsNot Nothing Then Throw New InvalidOperationException("The UI thread did not start", fallo)
     End Sub
 
     Private Sub CerrarTodo()
