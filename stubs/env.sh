@@ -30,11 +30,11 @@ printf 'Out %s\nLabel 2\n' "$stubs/var/tickets" > /etc/cups/cups-pdf-tickets.con
 lpadmin -p tickets -v cups-pdf:/tickets -m lsb/usr/cups-pdf/CUPS-PDF_noopt.ppd -E 2>/dev/null
 
 if [ -z "${DISPLAY:-}" ]; then
-    # Only where no Xvfb holds :99's lock: a second server started on a display that has one fails,
-    # and the program's connections to the first were seen to be reset now and then afterwards.
-    # A lock and socket that a stopped server left behind are removed first.
+    # Only where no live Xvfb holds :99's lock: a second server started on a display that has one
+    # fails, and the program's connections to the first were seen to be reset now and then
+    # afterwards. A lock and socket that a stopped server left behind are removed first.
     lock=$(cat /tmp/.X99-lock 2>/dev/null || true)
-    if ! grep -qsx Xvfb "/proc/${lock// /}/comm"; then
+    if ! grep -qs '^[0-9]* (Xvfb) [^ZX]' "/proc/${lock// /}/stat"; then
         rm -f /tmp/.X99-lock /tmp/.X11-unix/X99
         Xvfb :99 -screen 0 1280x1024x24 >/dev/null 2>&1 &
     fi
