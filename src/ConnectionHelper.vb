@@ -10,7 +10,8 @@ Module ConnectionHelper
         Caja = CajaS
 
 
-        Dim CadenaConexion As String = "Driver=Firebird/InterBase(r) driver;" & "User=SYSDBA;Password=masterkey;Database=" & miServidor
+        ' The account is the installation's, in the program's settings (blackPos.exe.config).
+        Dim CadenaConexion As String = "Driver=Firebird/InterBase(r) driver;" & "User=" & My.Settings.usuarioBD & ";Password=" & My.Settings.claveBD & ";Database=" & miServidor
         Dim Acceso As New Odbc.OdbcConnection(CadenaConexion)
 
         Acceso.Open()

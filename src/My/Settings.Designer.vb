@@ -69,6 +69,24 @@ Namespace My
                 Me("validado") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("SYSDBA")>  _
+        Public ReadOnly Property usuarioBD() As String
+            Get
+                Return CType(Me("usuarioBD"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("masterkey")>  _
+        Public ReadOnly Property claveBD() As String
+            Get
+                Return CType(Me("claveBD"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
