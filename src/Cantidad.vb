@@ -3,14 +3,14 @@ Imports System.Data.Odbc
 Imports System.IO.Ports
 Public Class cantidad
     ''' <summary>
-    ''' Last weight parsed from the scale. It is set only on a successful read, so a failed read
-    ''' leaves the previous value in place.
+    ''' The quantity that the last reading of the scale gave: the weight, or 1 where the read failed
+    ''' or the weight was zero.
     ''' </summary>
     Dim peso_bascula
     ''' <summary>
     ''' Sends "P" to the scale on the port named in the first config row and parses the reply. Any
-    ''' open, timeout or parse failure is swallowed, and a zero weight becomes 1. Callers read
-    ''' peso_bascula, not the return value.
+    ''' open, timeout or parse failure is swallowed, and the result is then 1, as it is for a zero
+    ''' weight.
     ''' </summary>
     Public Function ConsultaBascula() As Double
         Using conn As OdbcConnection = ConnectionHelper.OpenConnection()
@@ -61,7 +61,7 @@ Public Class cantidad
         ' The Catch runs when the weight is outside the quantity box range of 0 to 1,000,000,
         ' because setting Value then throws.
         Try
-            Call ConsultaBascula()
+            peso_bascula = ConsultaBascula()
             cuantos.Value = peso_bascula
             total.Text = Format(precio.Value * peso_bascula, "$###,##0.00")
         Catch
@@ -123,7 +123,7 @@ Public Class cantidad
                     End If
                 Else
                     'Guardar nuevo registro
-                    If 1 <= dt.Rows(0)("existencias") Then
+                    If cuantos.Value <= dt.Rows(0)("existencias") Then
                         Dim total As Decimal = cuantos.Value * precio.Value
                         Dim rs3 As Odbc.OdbcCommand
                         ' Subtotal and impuesto come from the stored product, not the entered
@@ -204,7 +204,7 @@ Public Class cantidad
     ''' </summary>
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
         Try
-            Call ConsultaBascula()
+            peso_bascula = ConsultaBascula()
             cuantos.Value = peso_bascula
             total.Text = Format(precio.Value * peso_bascula, "$###,##0.00")
         Catch

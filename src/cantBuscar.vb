@@ -35,7 +35,7 @@ Public Class cantBuscar
                 ' Stock is compared with the merged quantity, so repeated adds of one product
                 ' cannot exceed existencias.
                 If varcant <= infoBusca.Rows(0)("existencias") Then
-                    Dim actValor As New OdbcCommand("Update ventatemporal set cantidad=" & Val(varcant) & ", total=" & Val(total) & " where trim(upper(clave))=?", varConn)
+                    Dim actValor As New OdbcCommand("Update ventatemporal set cantidad=" & Val(varcant) & ", total=" & Val(total) & " where trim(clave)=?", varConn)
                     actValor.Parameters.AddWithValue("@clave", Trim(varCve))
                     actValor.ExecuteNonQuery()
                     sigo = 1
@@ -48,7 +48,7 @@ Public Class cantBuscar
                     laCaja.clave.Focus()
                 End If
             Else
-                If 1 <= infoBusca.Rows(0)("existencias") Then
+                If cuantos.Value <= infoBusca.Rows(0)("existencias") Then
                     Dim var_total As Decimal
                     var_total = cuantos.Value * precio.Value
                     ' subtotal takes the tax out of the price. Example: price 116 with impuesto

@@ -80,7 +80,8 @@ Public Class cobrar
             Dim termino As DateTime = DateTime.Now
             ' In a custom format, "/" becomes the current culture's date separator.
             Dim fec As String = termino.ToString("MM/dd/yyyy")
-            Dim logo = Bytes_Imagen(tabla4.Rows(0).Item("logot"))
+            ' A shop with no stored logo prints its receipts without one.
+            Dim logo = If(IsDBNull(tabla4.Rows(0).Item("logot")), Nothing, Bytes_Imagen(tabla4.Rows(0).Item("logot")))
             esticket = "si"
             max_descripcion = tabla4.Rows(0).Item("max_descripcion")
             ancho = tabla4.Rows(0).Item("ancho")
@@ -92,7 +93,7 @@ Public Class cobrar
 
 
                 codigo = Trim(tabla2.Rows(i).Item("clave").ToString)
-                Dim infprod As OdbcCommand = New OdbcCommand("Select * from productos where clave=?", cnx)
+                Dim infprod As OdbcCommand = New OdbcCommand("Select * from productos where trim(clave)=?", cnx)
                 infprod.Parameters.AddWithValue("@clave", codigo)
                 Dim lectprod = infprod.ExecuteReader
                 Dim prod As New DataTable
@@ -118,7 +119,7 @@ Public Class cobrar
                 ' The stock count drops by the quantity sold, for example 10 in stock minus 3 sold
                 ' leaves 7.
                 Dim newExist = prod.Rows(0).Item("existencias") - can
-                Dim contar As OdbcCommand = New OdbcCommand("Update productos set existencias=" & Val(newExist) & " where clave=?", cnx)
+                Dim contar As OdbcCommand = New OdbcCommand("Update productos set existencias=" & Val(newExist) & " where trim(clave)=?", cnx)
                 contar.Parameters.AddWithValue("@clave", codigo)
                 contar.ExecuteNonQuery()
 
@@ -270,7 +271,7 @@ Public Class cobrar
             ' last to first. With 3 rows, the order is 2, 1, 0.
             For i = 1 To tabla2.Rows.Count
                 Dim codigo As String = Trim(tabla2.Rows(tabla2.Rows.Count - i).Item("clave").ToString)
-                Dim infprod As OdbcCommand = New OdbcCommand("Select * from productos where clave=?", cnx)
+                Dim infprod As OdbcCommand = New OdbcCommand("Select * from productos where trim(clave)=?", cnx)
                 infprod.Parameters.AddWithValue("@clave", codigo)
                 Dim lectprod = infprod.ExecuteReader
                 Dim prod As New DataTable
@@ -293,7 +294,7 @@ Public Class cobrar
                 cmd2.ExecuteNonQuery()
 
                 Dim newExist = prod.Rows(0).Item("existencias") - can
-                Dim contar As OdbcCommand = New OdbcCommand("Update productos set existencias=" & Val(newExist) & " where clave=?", cnx)
+                Dim contar As OdbcCommand = New OdbcCommand("Update productos set existencias=" & Val(newExist) & " where trim(clave)=?", cnx)
                 contar.Parameters.AddWithValue("@clave", codigo)
                 contar.ExecuteNonQuery()
                 Dim leer As OdbcCommand

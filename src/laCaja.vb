@@ -30,40 +30,43 @@ Public Class laCaja
             Dim resultado As DialogResult = MessageBox.Show(pregunta, "Confirmación", MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
             'Si es yes procedemos a borrar
             If resultado = DialogResult.OK Then
-                On Error Resume Next
-                Using cnn As OdbcConnection = ConnectionHelper.OpenConnection
-                    Dim cm_borra As New OdbcCommand("DELETE FROM ventatemporal where clave=?", cnn)
-                    ' Cells(0) is the hidden clave column, first in the Load query. Every
-                    ' ventatemporal row with that clave is deleted, not only the selected one.
-                    cm_borra.Parameters.AddWithValue("@clave", Me.Gridcaja.CurrentRow.Cells(0).Value)
-                    cm_borra.ExecuteNonQuery()
+                Try
+                    Using cnn As OdbcConnection = ConnectionHelper.OpenConnection
+                        Dim cm_borra As New OdbcCommand("DELETE FROM ventatemporal where trim(clave)=?", cnn)
+                        ' Cells(0) is the hidden clave column, first in the Load query. Every
+                        ' ventatemporal row with that clave is deleted, not only the selected one.
+                        cm_borra.Parameters.AddWithValue("@clave", Me.Gridcaja.CurrentRow.Cells(0).Value)
+                        cm_borra.ExecuteNonQuery()
 
-                    Dim cm As New OdbcCommand("select clave, nombre, cantidad, precio, total from ventatemporal", cnn)
-                    Dim dr As OdbcDataReader = cm.ExecuteReader
-                    Dim dt As New DataTable
-                    dt.Load(dr)
-                    Me.Gridcaja.DataSource = dt
-                    'Recalculo el total
-                    Dim cm3 As New OdbcCommand("select sum(total), sum(subtotal) as ssub, sum(cantidad) as cuantos from ventatemporal", cnn)
-                    Dim drt3 As OdbcDataReader = cm3.ExecuteReader
-                    Dim dt2 As New DataTable
-                    dt2.Load(drt3)
-                    Dim tiene_texto As Integer
-                    ' On an empty ticket SUM returns NULL, which reads back as an empty string, so
-                    ' a zero length here means nothing is left and the fixed zero total is shown.
-                    tiene_texto = Len(dt2.Rows(0).Item(2).ToString)
-                    If dt2.Rows.Count > 0 And tiene_texto > 0 Then
-                        total_venta.Text = Format((dt2.Rows(0).Item(0)))
-                    Else
-                        total_venta.Text = "$0.00"
-                    End If
+                        Dim cm As New OdbcCommand("select clave, nombre, cantidad, precio, total from ventatemporal", cnn)
+                        Dim dr As OdbcDataReader = cm.ExecuteReader
+                        Dim dt As New DataTable
+                        dt.Load(dr)
+                        Me.Gridcaja.DataSource = dt
+                        'Recalculo el total
+                        Dim cm3 As New OdbcCommand("select sum(total), sum(subtotal) as ssub, sum(cantidad) as cuantos from ventatemporal", cnn)
+                        Dim drt3 As OdbcDataReader = cm3.ExecuteReader
+                        Dim dt2 As New DataTable
+                        dt2.Load(drt3)
+                        Dim tiene_texto As Integer
+                        ' On an empty ticket SUM returns NULL, which reads back as an empty string, so
+                        ' a zero length here means nothing is left and the fixed zero total is shown.
+                        tiene_texto = Len(dt2.Rows(0).Item(2).ToString)
+                        If dt2.Rows.Count > 0 And tiene_texto > 0 Then
+                            total_venta.Text = "$" & Format((dt2.Rows(0).Item(0)))
+                        Else
+                            total_venta.Text = "$0.00"
+                        End If
 
-                    mensaje.Text = "El producto se eliminó correctamente"
-                    mensaje.Visible = True
-                    Pausa(1)
-                    mensaje.Visible = False
-                    Me.clave.Focus()
-                End Using
+                        mensaje.Text = "El producto se eliminó correctamente"
+                        mensaje.Visible = True
+                        Pausa(1)
+                        mensaje.Visible = False
+                        Me.clave.Focus()
+                    End Using
+                Catch ex As Exception
+                    MessageBox.Show(ex.Message, "Atención", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                End Try
 
 
             End If

@@ -38,7 +38,7 @@ Public Class CajaTests
                  Programa.Forms.laCaja.Show()
                  Dim dialogo As String = Nothing
                  Responder(Of cantidad)(Sub(f)
-                                            dialogo = f.Label2.Text & " " & f.precio.Value
+                                            dialogo = f.Label2.Text & " " & f.precio.Value & " " & f.cuantos.Value
                                             f.cuantos.Value = 2
                                             f.Button1.PerformClick()
                                         End Sub)
@@ -46,7 +46,7 @@ Public Class CajaTests
                  Programa.Forms.laCaja.Button1.PerformClick()
                  Agregar("750", 1.5D)
 
-                 Assert.Equal("REFRESCO 10.00", dialogo)
+                 Assert.Equal("REFRESCO 10.00 1", dialogo)
                  Dim ticket = Lineas()
                  Assert.Single(ticket.Rows)
                  Assert.Equal(3.5D, CDec(ticket.Rows(0)("cantidad")))
@@ -72,11 +72,11 @@ Public Class CajaTests
     Public Sub Busqueda_filtra_por_nombre_y_agrega_por_boton_y_por_doble_clic()
         EnUi(Sub()
                  Producto("750", "Refresco", 6, 10, 5)
-                 Producto("100", "Pan blanco", 2, 4, 10)
+                 Producto("pb1", "Pan blanco", 2, 4, 10)
                  Producto("101", "Pan dulce", 3, 5, 10)
                  Programa.Forms.laCaja.Show()
-                 Assert.Equal({"100", "101", "750"}, AgregarBuscando("100", 2, False))
-                 Assert.Equal({"100", "101"}, AgregarBuscando("100", 1, True, "pA"))
+                 Assert.Equal({"101", "750", "pb1"}, AgregarBuscando("pb1", 2, False))
+                 Assert.Equal({"101", "pb1"}, AgregarBuscando("pb1", 1, True, "pA"))
                  Dim ticket = Lineas()
                  Assert.Single(ticket.Rows)
                  Assert.Equal(3D, CDec(ticket.Rows(0)("cantidad")))
@@ -89,14 +89,14 @@ Public Class CajaTests
     Public Sub Ambos_dialogos_rechazan_lo_que_pasa_de_las_existencias()
         EnUi(Sub()
                  Producto("750", "Refresco", 6, 10, 3)
-                 Producto("200", "Agotado", 1, 2, 0)
+                 Producto("200", "Escaso", 1, 2, 1)
                  Programa.Forms.laCaja.Show()
                  Agregar("750", 2)
                  For Each buscando In {False, True}
                      Mensaje("OK")
                      If buscando Then AgregarBuscando("750", 2, False) Else Agregar("750", 2)
                      Mensaje("OK")
-                     If buscando Then AgregarBuscando("200", 1, False) Else Agregar("200", 1)
+                     If buscando Then AgregarBuscando("200", 2, False) Else Agregar("200", 2)
                  Next
                  Assert.Equal(Enumerable.Repeat(SinExistencias, 4), Mensajes)
                  Dim ticket = Lineas()
@@ -115,7 +115,7 @@ Public Class CajaTests
     <Fact>
     Public Sub Eliminar_quita_el_renglon_seleccionado()
         EnUi(Sub()
-                 Producto("750", "Refresco", 6, 10, 5)
+                 Producto(" 750", "Refresco", 6, 10, 5)
                  Producto("100", "Pan", 2, 4, 10)
                  Dim caja = Programa.Forms.laCaja
                  caja.Show()
@@ -147,9 +147,10 @@ Public Class CajaTests
     <Fact>
     Public Sub Cobrar_registra_la_nota_siguiente_y_baja_las_existencias()
         EnUi(Sub()
-                 Producto("750", "Refresco", 6, 10, 5)
+                 Producto("750 ", "Refresco", 6, 10, 5)
                  Producto("100", "Pan", 2, 4, 10)
                  Ejecuta("insert into salidas(nnota, fecha, clave, total) values (?, ?, ?, ?)", 41, "12/01/2026", "750", 10)
+                 Ejecuta("update negocio set logot = null")
                  Dim caja = Programa.Forms.laCaja
                  caja.Show()
                  Agregar("750", 2)
@@ -179,7 +180,7 @@ Public Class CajaTests
     <Fact>
     Public Sub Cobrar_sin_ticket_registra_el_costo_del_producto_desde_la_nota_uno()
         EnUi(Sub()
-                 Producto("750", "Refresco", 6, 10, 5)
+                 Producto("750 ", "Refresco", 6, 10, 5)
                  Dim caja = Programa.Forms.laCaja
                  caja.Show()
                  Agregar("750", 2)

@@ -18,10 +18,11 @@ Module Pantalla
     Private WithEvents reloj As System.Windows.Forms.Timer
     Private ReadOnly respuestas As New List(Of KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form)))
     Private pendiente As Form
+    Private logo As Object
 
     ''' <summary>
     ''' Runs the steps on the UI thread from a clean state: no open forms, empty tables, and
-    ''' negocio's printer, copies and widths and config's port as the schema makes them.
+    ''' negocio's printer, copies, widths and logo and config's port as the schema makes them.
     ''' </summary>
     Public Sub EnUi(pasos As Action)
         If ancla Is Nothing Then Arrancar()
@@ -98,6 +99,7 @@ Module Pantalla
         Dim db = Process.Start(New ProcessStartInfo("bash", """" & IO.Path.Combine(Raiz, "stubs", "db.sh") & """ """ & Application.StartupPath & """") With {.UseShellExecute = False})
         db.WaitForExit()
         Assert.Equal(0, db.ExitCode)
+        logo = Consulta("select logot from negocio").Rows(0)(0)
 
         Dim listo As New ManualResetEvent(False)
         Dim fallo As Exception = Nothing
@@ -137,7 +139,7 @@ Module Pantalla
         For Each tabla In {"productos", "ventatemporal", "salidas", "departamentos"}
             Ejecuta("delete from " & tabla)
         Next
-        Ejecuta("update negocio set impresora = ?, no_ticket = ?, ancho = ?, max_descripcion = ?", "- No imprimir ticket -", 1, 40, 20)
+        Ejecuta("update negocio set impresora = ?, no_ticket = ?, ancho = ?, max_descripcion = ?, logot = ?", "- No imprimir ticket -", 1, 40, 20, logo)
         Ejecuta("update config set puerto = ?", "COM1")
     End Sub
 
