@@ -15,12 +15,12 @@ Public Class inventario
 
                 gridInventario.ColumnHeadersDefaultCellStyle.Font = New Font("Bookman Old Style", 9)
 
-                Dim cda2 As New Odbc.OdbcCommand("Select sum(existencias*costo) as tinventario, count(clave) as cuantos from productos", conn)
+                Dim cda2 As New Odbc.OdbcCommand("Select coalesce(sum(existencias*costo), 0) as tinventario, count(clave) as cuantos from productos", conn)
                 Dim datos2 As Odbc.OdbcDataReader = cda2.ExecuteReader()
                 Dim importe2 As New DataTable
                 importe2.Load(datos2)
-                ' The stock value is the sum of existencias times costo, rounded to two decimals.
-                ' For example, 1234.567 shows as "$ 1234.57".
+                ' The stock value is the sum of existencias times costo, rounded to two decimals,
+                ' and 0 with no products. For example, 1234.567 shows as "$ 1234.57".
                 Dim totalInventario = Math.Round(importe2.Rows(0)("tinventario"), 2)
                 ' This format keeps decimals on a count, so 1234 products show as "1,234.00".
                 Dim totalProductosInventario As String = Format(importe2.Rows(0)("cuantos"), "###,##0.00")
@@ -41,17 +41,17 @@ Public Class inventario
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         ' Deleting is allowed unless the label holds the exact text Load writes when the table has
-        ' no products.
-        If totalProductos.Text <> "Total productos: 0" Then
+        ' no products, or the grid has no selected row, as after a search that found nothing.
+        If totalProductos.Text <> "Total productos: 0" AndAlso gridInventario.CurrentRow IsNot Nothing Then
 
             Dim eliminar As New DialogResult
             eliminar = MessageBox.Show("Desea eliminar el producto seleccionado?" & Chr(13) & Chr(13) & gridInventario.CurrentRow.Cells("descripcion").Value.ToString.ToUpper, "Confirmación", MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
             If eliminar = DialogResult.OK Then
                 Using conn = ConnectionHelper.OpenConnection()
-                    Dim eliminarProducto As New Odbc.OdbcCommand("delete from productos where clave=?", conn)
+                    Dim eliminarProducto As New Odbc.OdbcCommand("delete from productos where trim(clave)=?", conn)
                     ' ODBC binds "?" markers by position, so the "@clave" name is not used in
-                    ' matching. The key comes from the first grid column, upper-cased.
-                    eliminarProducto.Parameters.AddWithValue("@clave", gridInventario.CurrentRow.Cells(0).Value.ToString.ToUpper)
+                    ' matching. The key comes from the first grid column, which shows it trimmed.
+                    eliminarProducto.Parameters.AddWithValue("@clave", gridInventario.CurrentRow.Cells(0).Value.ToString)
                     eliminarProducto.ExecuteNonQuery()
 
                     ' This column list is wider than the one in Load and the search, so after a
@@ -128,8 +128,8 @@ Public Class inventario
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         ' The adjust dialog opens unless the label is exactly "0", the text written after a delete
-        ' leaves the table empty.
-        If totalProductos.Text = "0" Then
+        ' leaves the table empty, or the grid has no selected row.
+        If totalProductos.Text = "0" OrElse gridInventario.CurrentRow Is Nothing Then
         Else
             ajustar.ShowDialog()
         End If

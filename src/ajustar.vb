@@ -26,7 +26,7 @@ Public Class ajustar
             ' The entered value is a signed change, not a new count: stock 12 with -3.5 entered
             ' writes 8.5.
             Dim total = existe + existencia.Value
-            Dim escribir As New OdbcCommand("Update productos set existencias=? where clave=?", cn)
+            Dim escribir As New OdbcCommand("Update productos set existencias=? where trim(clave)=?", cn)
             escribir.Parameters.AddWithValue("existencias", total)
             escribir.Parameters.AddWithValue("clave", inventario.gridInventario.CurrentRow.Cells("clave").Value)
             escribir.ExecuteNonQuery()

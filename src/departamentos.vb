@@ -66,9 +66,8 @@ Public Class departamentos
 
         Using Conexion As Odbc.OdbcConnection = ConnectionHelper.OpenConnection
 
-            ' Only the empty string stops here; a name of spaces passes and is stored as its
-            ' trimmed value.
-            If Me.nombre.Text = "" Then
+            ' An empty name, or one of spaces only, stops here; others are stored trimmed.
+            If Trim(Me.nombre.Text) = "" Then
                 MessageBox.Show("Por favor ingresa un nombre", "¡Atención!", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Me.nombre.Focus()
                 Exit Sub

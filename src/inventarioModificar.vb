@@ -135,7 +135,7 @@ Public Class inventarioModificar
                 familia.DataSource = registrosg
                 familia.ValueMember = "departamento"
 
-                com = New OdbcCommand("Select inventario, clave, descripcion, departamento, costo, precio, existencias, tipo from productos where clave=?", introducir)
+                com = New OdbcCommand("Select inventario, clave, descripcion, departamento, costo, precio, existencias, tipo from productos where trim(clave)=?", introducir)
                 com.Parameters.AddWithValue("?", inventario.gridInventario.CurrentRow.Cells("clave").Value)
                 fila = com.ExecuteReader
                 registros = New DataTable()

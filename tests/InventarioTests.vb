@@ -28,6 +28,23 @@ Public Class InventarioTests
     End Sub
 
     <Fact>
+    Public Sub Sin_renglon_la_cuenta_es_cero_y_eliminar_y_ajustar_no_hacen_nada()
+        EnUi(Sub()
+                 Programa.Forms.inventario.Show()
+                 Assert.Equal("Total productos: 0", Programa.Forms.inventario.totalProductos.Text)
+                 Programa.Forms.inventario.Close()
+                 Producto("750", "Refresco", 6, 10, 5)
+                 Dim pantalla = Programa.Forms.inventario
+                 pantalla.Show()
+                 pantalla.buscar.Text = "pan"
+                 pantalla.Button3.PerformClick()
+                 pantalla.Button5.PerformClick()
+                 Assert.Empty(Mensajes)
+                 Assert.Single(Productos().Rows)
+             End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Agregar_da_de_alta_el_producto_con_su_departamento()
         EnUi(Sub()
                  Ejecuta("insert into departamentos(departamento) values (?), (?)", "Abarrotes", "Bebidas")
@@ -79,7 +96,7 @@ Public Class InventarioTests
     <Fact>
     Public Sub Modificar_guarda_el_producto_seleccionado()
         EnUi(Sub()
-                 Producto("750", "Refresco", 6, 10, 5)
+                 Producto(" 750 ", "Refresco", 6, 10, 5)
                  Producto("100", "Pan", 2, 4, 10)
                  Dim pantalla = Programa.Forms.inventario
                  pantalla.Show()
@@ -129,10 +146,10 @@ Public Class InventarioTests
     Public Sub Eliminar_borra_el_producto_seleccionado()
         EnUi(Sub()
                  Producto("750", "Refresco", 6, 10, 5)
-                 Producto("100", "Pan", 2, 4, 10)
+                 Producto(" pan1", "Pan", 2, 4, 10)
                  Dim pantalla = Programa.Forms.inventario
                  pantalla.Show()
-                 Seleccionar(pantalla.gridInventario, "100")
+                 Seleccionar(pantalla.gridInventario, "pan1")
                  Mensaje("OK")
                  pantalla.Button3.PerformClick()
 
@@ -197,7 +214,7 @@ Public Class InventarioTests
     <Fact>
     Public Sub Ajustar_suma_la_cantidad_con_su_signo()
         EnUi(Sub()
-                 Producto("750", "Refresco", 6, 10, 5)
+                 Producto(" 750", "Refresco", 6, 10, 5)
                  Dim pantalla = Programa.Forms.inventario
                  pantalla.Show()
                  Dim vista As String = Nothing
