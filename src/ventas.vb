@@ -32,14 +32,14 @@ Public Class ventas
 
             table22.Load(dr22)
             gridVentas.DataSource = table22
-            ' With no rows, the totals query is skipped and the labels keep their previous text.
+            ' With no rows, the totals query is skipped and both labels show $ 0.00, as on load.
             If table22.Rows.Count > 0 Then
                 Dim query2 As OdbcCommand
                 Dim dr232 As OdbcDataReader
                 Dim table232 As DataTable
-                ' utilidad is the sum of costo times cantidad; for example, costo 2.50 with
-                ' cantidad 4 adds 10.00.
-                query2 = New OdbcCommand("SELECT sum(total) as tt, sum(costo*cantidad) as utilidad from salidas WHERE fecha between ? and ?", conn)
+                ' utilidad is the sum of total less costo times cantidad; for example, a total of
+                ' 12.00 with costo 2.50 and cantidad 4 adds 2.00.
+                query2 = New OdbcCommand("SELECT sum(total) as tt, sum(total-costo*cantidad) as utilidad from salidas WHERE fecha between ? and ?", conn)
                 query2.Parameters.AddWithValue("@fr1", fr1)
                 query2.Parameters.AddWithValue("@fr2", fr2)
                 dr232 = query2.ExecuteReader
@@ -49,6 +49,9 @@ Public Class ventas
 
                 total.Text = "$" & Math.Round(table232.Rows(0).Item("tt"), 2)
                 utilidad.Text = "$" & Math.Round(table232.Rows(0).Item("utilidad"), 2)
+            Else
+                total.Text = "$ 0.00"
+                utilidad.Text = "$ 0.00"
             End If
         End Using
     End Sub

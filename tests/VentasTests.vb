@@ -14,7 +14,14 @@ Public Class VentasTests
 
                  Assert.Equal(3, pantalla.gridVentas.RowCount)
                  Assert.Equal("$60.00", pantalla.total.Text)
-                 Assert.Equal("$18.00", pantalla.utilidad.Text)
+                 Assert.Equal("$42.00", pantalla.utilidad.Text)
+
+                 pantalla.fperiodo1.Value = New Date(2026, 12, 2)
+                 pantalla.fperiodo2.Value = New Date(2026, 12, 4)
+                 pantalla.Button5.PerformClick()
+                 Assert.Equal(0, pantalla.gridVentas.RowCount)
+                 Assert.Equal("$ 0.00", pantalla.total.Text)
+                 Assert.Equal("$ 0.00", pantalla.utilidad.Text)
              End Sub)
     End Sub
 End Class
