@@ -6,8 +6,7 @@ Module ConnectionHelper
     ''' </summary>
     Public Function OpenConnection() As OdbcConnection
         Dim miServidor As String = Application.StartupPath & "\" + "blk.fdb;"
-        Dim CajaS As String = "servidor"
-        Caja = CajaS
+        Caja = "servidor"
 
 
         ' The account is the installation's, in the program's settings (blackPos.exe.config).
@@ -15,10 +14,6 @@ Module ConnectionHelper
         Dim Acceso As New Odbc.OdbcConnection(CadenaConexion)
 
         Acceso.Open()
-
-        Dim rsCaja As Odbc.OdbcCommand
-        rsCaja = New Odbc.OdbcCommand(CadenaConexion)
-
 
         Return Acceso
 

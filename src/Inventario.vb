@@ -146,7 +146,7 @@ Public Class inventario
         Dim elaplicacion As Microsoft.Office.Interop.Excel.Application
         Dim ellibrotrabajo As Microsoft.Office.Interop.Excel.Workbook
         Dim lahoja As Microsoft.Office.Interop.Excel.Worksheet
-        Dim i As Integer, j As Integer, z As Integer, c As Integer
+        Dim i As Integer, j As Integer, z As Integer
 
         Dim columns As Integer, columnTotales As Integer, columnTotalesIncremento As Integer, renglonActual As Integer, o As Integer
 
@@ -163,8 +163,6 @@ Public Class inventario
         For i = 0 To ElGrid.Columns.Count - 1
             If ElGrid.Columns(i).Visible = True Then
                 columnTotales = columnTotales + 1
-            Else
-                columnTotales = columnTotales
             End If
         Next
 
@@ -177,8 +175,7 @@ Public Class inventario
 
         For i = 0 To columnTotales + columnTotalesIncremento - 1
             If ElGrid.Columns(i).Visible = True Then
-                lahoja.Cells(1, i + 1) = ElGrid.Columns(i).Name.ToString
-            Else
+                lahoja.Cells(1, i + 1) = ElGrid.Columns(i).Name
             End If
         Next
 
@@ -187,14 +184,12 @@ Public Class inventario
                 For z = 0 To columns - 1  'Para cada columna del grid  
                     If ElGrid.Columns(z).Visible = True Then
                         lahoja.Cells(j + 2, z + 1) = ElGrid.Rows(j).Cells(z).Value 'Escribimos una a una en cada celda de la lahoja el contenido de las celdas del grid  
-                    Else
                     End If
                 Next
             Else
                 For o = 0 To columns - 1  'Para cada columna del grid  
                     If ElGrid.Columns(o).Visible = True Then
                         lahoja.Cells(j + 2, o + 1) = ElGrid.Rows(j).Cells(o).Value 'Escribimos una a una en cada celda de la lahoja el contenido de las celdas del grid  
-                    Else
                     End If
                 Next
             End If

@@ -1,5 +1,4 @@
 Imports System.Data.Odbc
-Imports blackPos.ajustes
 
 
 Public Class inventarioModificar
@@ -7,7 +6,7 @@ Public Class inventarioModificar
     ''' <summary>
     ''' posx and posy hold the point where the mouse grabbed the header, relative to the header.
     ''' </summary>
-    Dim tipoR, posx, posy
+    Dim posx, posy
     Private Sub Aceptar_Click(sender As System.Object, e As System.EventArgs) Handles aceptar.Click
         ' An empty name or a zero price blocks the save. A zero cost or zero stock is accepted.
         If nombre.Text.Length <> 0 Then
@@ -27,7 +26,6 @@ Public Class inventarioModificar
                     Dim registros As DataTable
 
                     Dim cmd As OdbcCommand
-                    Dim regis As Integer
                     ' Parameters are positional, so the AddWithValue calls below must stay in the
                     ' same order as the question marks. The key can be edited because the row is
                     ' matched on the old key, not on the one typed in.
@@ -43,7 +41,7 @@ Public Class inventarioModificar
                     ' editing. It must be read before the grid's DataSource is replaced further
                     ' down.
                     cmd.Parameters.AddWithValue("?", Trim(inventario.gridInventario.CurrentRow.Cells(0).Value.ToString))
-                    regis = cmd.ExecuteNonQuery()
+                    cmd.ExecuteNonQuery()
 
                     ' Keeps clave as the first column and departamento as the second. The Load
                     ' handler reads them by position as Cells(0) and Cells(1).
