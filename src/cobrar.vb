@@ -11,7 +11,6 @@ Public Class cobrar
             ' The unaliased sum(total) column is read by the name "sum", so this relies on the
             ' driver returning that column name. If ventatemporal is empty, the sum is DBNull and
             ' Math.Round fails.
-            Dim mitotal = Math.Round(total.Rows(0).Item("sum"), 2)
             ' Setting paga.Text fires paga_TextChanged, so the change box starts at 0 when the
             ' amount paid equals the total.
             paga.Text = Math.Round(total.Rows(0).Item("sum"), 2)
@@ -30,7 +29,6 @@ Public Class cobrar
             ' 100 paid, change is 12.5. If the amount paid is less, the box is left blank. Val
             ' turns non-numeric text into 0.
             If total.Rows(0).Item("total") <= Val(paga.Text) Then
-                miCambio.Text = Format(Val(paga.Text) - total.Rows(0).Item("total"), "")
                 miCambio.Text = Val(Me.paga.Text) - total.Rows(0).Item("total")
 
             Else
@@ -77,9 +75,8 @@ Public Class cobrar
             ' print.
             Dim ticketnum As Object = tabla4.Rows(0).Item("no_ticket")
             Dim imp As String = Trim(tabla4.Rows(0).Item("impresora"))
-            Dim termino As DateTime = DateTime.Now
             ' In a custom format, "/" becomes the current culture's date separator.
-            Dim fec As String = termino.ToString("MM/dd/yyyy")
+            Dim fec As String = DateTime.Now.ToString("MM/dd/yyyy")
             ' A shop with no stored logo prints its receipts without one.
             Dim logo = If(IsDBNull(tabla4.Rows(0).Item("logot")), Nothing, Bytes_Imagen(tabla4.Rows(0).Item("logot")))
             esticket = "si"
@@ -98,20 +95,17 @@ Public Class cobrar
                 Dim lectprod = infprod.ExecuteReader
                 Dim prod As New DataTable
                 prod.Load(lectprod)
-                Dim cla As Object = codigo
                 Dim nom As Object = Trim(tabla2.Rows(i).Item("nombre").ToString)
                 Dim prec As Object = tabla2.Rows(i).Item("precio").ToString
                 Dim tot As Object = tabla2.Rows(i).Item("total").ToString
                 Dim can As Object = tabla2.Rows(i).Item("cantidad").ToString
-                Dim com As Object = tabla2.Rows(0).Item("comentario").ToString
                 Dim subt As Object = tabla2.Rows(i).Item("subtotal").ToString
                 Dim fami As Object = "Producto temporal"
                 ' The item's clave must exist in productos, otherwise Rows(0) throws.
                 Dim cost As Object = prod.Rows(0).Item("costo").ToString
-                Dim te As DateTime = DateTime.Now
-                Dim t As String = te.ToLongTimeString
+                Dim t As String = DateTime.Now.ToLongTimeString
                 Dim cmd2 As OdbcCommand = New OdbcCommand("insert into salidas(cambio, pago, Hora, fecha, usuario, nnota, clave, nombre, familia, precio, total, costo, cantidad, tventa, subtotal, caja) values(" & Val(Me.miCambio.Text) & ", " & Val(Me.paga.Text) & ", '" & t & "', '" & fec & "', 'Administrador', " & numnota & " , ?, ?, '" & Trim(fami) & "', " & prec & ", " & tot & ", " & cost & ", " & can & ", 'Efectivo', " & subt & ", ?)", cnx)
-                cmd2.Parameters.AddWithValue("@clave", Trim(cla))
+                cmd2.Parameters.AddWithValue("@clave", codigo)
                 cmd2.Parameters.AddWithValue("@nombre", Trim(nom))
                 cmd2.Parameters.AddWithValue("@caja", Trim(Caja))
                 cmd2.ExecuteNonQuery()
@@ -183,9 +177,9 @@ Public Class cobrar
                         For j As Integer = 0 To tabla2.Rows.Count - 1
                             ' Because "#" shows no leading zero, 1234.5 becomes "1,234.50" and 0.5
                             ' becomes ".50".
-                            canti = Format(tabla2.Rows(j).Item("cantidad"), "###,###.00").ToString
+                            canti = Format(tabla2.Rows(j).Item("cantidad"), "###,###.00")
                             descr = tabla2.Rows(j).Item("nombre").ToString
-                            impo = Format(tabla2.Rows(j).Item("total"), "###,###.00").ToString
+                            impo = Format(tabla2.Rows(j).Item("total"), "###,###.00")
 
                             ' With a limit of 20 and a 32-character name, only the first 20
                             ' characters are printed, and only when truncar is checked.
@@ -237,10 +231,8 @@ Public Class cobrar
     ''' as the image is in use. Passing Nothing makes the MemoryStream constructor throw.
     ''' </summary>
     Public Function Bytes_Imagen(ByVal bytes() As Byte) As Image
-        Dim Imagen As Image = Nothing
         Dim MemStr As New System.IO.MemoryStream(bytes)
-        Imagen = Image.FromStream(MemStr)
-        Return Imagen
+        Return Image.FromStream(MemStr)
     End Function
     ''' <summary>
     ''' Records the sale the same way as Button1 but prints no receipt, and always runs the backup
@@ -265,8 +257,7 @@ Public Class cobrar
             Dim tabla2 As New DataTable
             lectura = selec.ExecuteReader
             tabla2.Load(lectura)
-            Dim termino As DateTime = DateTime.Now
-            Dim fec As String = termino.ToString("MM/dd/yyyy")
+            Dim fec As String = DateTime.Now.ToString("MM/dd/yyyy")
             ' The loop counts i from 1 to Count and reads index Count - i, so rows are visited
             ' last to first. With 3 rows, the order is 2, 1, 0.
             For i = 1 To tabla2.Rows.Count
@@ -276,19 +267,16 @@ Public Class cobrar
                 Dim lectprod = infprod.ExecuteReader
                 Dim prod As New DataTable
                 prod.Load(lectprod)
-                Dim cla As Object = codigo
                 Dim nom As Object = Trim(tabla2.Rows(tabla2.Rows.Count - i).Item("nombre").ToString)
                 Dim prec As Object = tabla2.Rows(tabla2.Rows.Count - i).Item("precio").ToString
                 Dim tot As Object = tabla2.Rows(tabla2.Rows.Count - i).Item("total").ToString
                 Dim can As Object = tabla2.Rows(tabla2.Rows.Count - i).Item("cantidad").ToString
-                Dim com As Object = tabla2.Rows(0).Item("comentario").ToString
                 Dim subt As Object = tabla2.Rows(tabla2.Rows.Count - i).Item("subtotal").ToString
                 Dim fami As Object = "Producto temporal"
                 Dim cost As Object = prod.Rows(0).Item("costo").ToString
-                Dim te As DateTime = DateTime.Now
-                Dim t As String = te.ToShortTimeString
+                Dim t As String = DateTime.Now.ToShortTimeString
                 Dim cmd2 As OdbcCommand = New OdbcCommand("insert into salidas(cambio, pago, Hora, fecha, usuario, nnota, clave, nombre, familia, precio, total, costo, cantidad, tventa, subtotal, caja) values(" & Val(Me.miCambio.Text) & ", " & Val(Me.paga.Text) & ", '" & t & "', '" & fec & "', 'Administrador', " & numnota & " , ?, ?, '" & Trim(fami) & "', " & prec & ", " & tot & ", " & cost & ", " & can & ", 'Efectivo', " & subt & ", ?)", cnx)
-                cmd2.Parameters.AddWithValue("@clave", Trim(cla))
+                cmd2.Parameters.AddWithValue("@clave", codigo)
                 cmd2.Parameters.AddWithValue("@nombre", Trim(nom))
                 cmd2.Parameters.AddWithValue("@caja", Trim(Caja))
                 cmd2.ExecuteNonQuery()
