@@ -74,7 +74,7 @@ Public Class departamentos
             End If
 
             Dim comando As New OdbcCommand("Insert into departamentos(departamento) values(?)", Conexion)
-            comando.Parameters.AddWithValue("@departamento", Trim(Me.nombre.Text()))
+            comando.Parameters.AddWithValue("@departamento", Trim(Me.nombre.Text))
 
             comando.ExecuteNonQuery()
 
@@ -99,14 +99,14 @@ Public Class departamentos
 
                 ' The trimmed name is shown for confirmation and is also the exact-match key of
                 ' the delete, so every row equal to it is removed.
-                Dim Comessage As String = Trim(Me.gridDepas.CurrentRow.Cells(0).Value)
+                Dim departamento As String = Trim(Me.gridDepas.CurrentRow.Cells(0).Value)
 
-                Dim stay = MessageBox.Show("Desea eliminar el departamento seleccionado?" & Chr(13) & Chr(13) & Comessage, "Confirmación", MessageBoxButtons.YesNo, MessageBoxIcon.Information)
+                Dim respuesta = MessageBox.Show("Desea eliminar el departamento seleccionado?" & Chr(13) & Chr(13) & departamento, "Confirmación", MessageBoxButtons.YesNo, MessageBoxIcon.Information)
 
-                If stay = Windows.Forms.DialogResult.Yes Then
+                If respuesta = Windows.Forms.DialogResult.Yes Then
 
                     Dim comando As New OdbcCommand("delete from departamentos where departamento=?", Conexion)
-                    comando.Parameters.AddWithValue("@departamento", Comessage)
+                    comando.Parameters.AddWithValue("@departamento", departamento)
 
                     comando.ExecuteNonQuery()
 

@@ -27,28 +27,28 @@ Public Class ventas
             ' ODBC binds the ? markers by position, so these values must stay in this order.
             query.Parameters.AddWithValue("@fr1", fr1)
             query.Parameters.AddWithValue("@fr2", fr2)
-            Dim dr22 As OdbcDataReader = query.ExecuteReader()
-            Dim table22 As New DataTable()
+            Dim dr As OdbcDataReader = query.ExecuteReader()
+            Dim tabla As New DataTable()
 
-            table22.Load(dr22)
-            gridVentas.DataSource = table22
+            tabla.Load(dr)
+            gridVentas.DataSource = tabla
             ' With no rows, the totals query is skipped and both labels show $ 0.00, as on load.
-            If table22.Rows.Count > 0 Then
+            If tabla.Rows.Count > 0 Then
                 Dim query2 As OdbcCommand
-                Dim dr232 As OdbcDataReader
-                Dim table232 As DataTable
+                Dim dr2 As OdbcDataReader
+                Dim tabla2 As DataTable
                 ' utilidad is the sum of total less costo times cantidad; for example, a total of
                 ' 12.00 with costo 2.50 and cantidad 4 adds 2.00.
                 query2 = New OdbcCommand("SELECT sum(total) as tt, sum(total-costo*cantidad) as utilidad from salidas WHERE fecha between ? and ?", conn)
                 query2.Parameters.AddWithValue("@fr1", fr1)
                 query2.Parameters.AddWithValue("@fr2", fr2)
-                dr232 = query2.ExecuteReader
+                dr2 = query2.ExecuteReader
 
-                table232 = New DataTable
-                table232.Load(dr232)
+                tabla2 = New DataTable
+                tabla2.Load(dr2)
 
-                total.Text = "$" & Math.Round(table232.Rows(0).Item("tt"), 2)
-                utilidad.Text = "$" & Math.Round(table232.Rows(0).Item("utilidad"), 2)
+                total.Text = "$" & Math.Round(tabla2.Rows(0).Item("tt"), 2)
+                utilidad.Text = "$" & Math.Round(tabla2.Rows(0).Item("utilidad"), 2)
             Else
                 total.Text = "$ 0.00"
                 utilidad.Text = "$ 0.00"
