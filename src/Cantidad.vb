@@ -1,4 +1,3 @@
-Imports System.Data
 Imports System.Data.Odbc
 Imports System.IO.Ports
 Public Class cantidad
@@ -39,7 +38,7 @@ Public Class cantidad
                     For index = 1 To 7
                         dgSerial = bascula.ReadChar()
                         If dgSerial <> 32 Then
-                            pp_final = pp_final & Chr(dgSerial).ToString
+                            pp_final = pp_final & Chr(dgSerial)
                         End If
                     Next
                     ' CDbl parses with the current culture's decimal separator.

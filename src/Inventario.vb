@@ -44,7 +44,7 @@ Public Class inventario
         ' no products, or the grid has no selected row, as after a search that found nothing.
         If totalProductos.Text <> "Total productos: 0" AndAlso gridInventario.CurrentRow IsNot Nothing Then
 
-            Dim eliminar As New DialogResult
+            Dim eliminar As DialogResult
             eliminar = MessageBox.Show("Desea eliminar el producto seleccionado?" & Chr(13) & Chr(13) & gridInventario.CurrentRow.Cells("descripcion").Value.ToString.ToUpper, "Confirmación", MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
             If eliminar = DialogResult.OK Then
                 Using conn = ConnectionHelper.OpenConnection()

@@ -31,7 +31,7 @@ Public Class cantBuscar
                 ' The stored price is ignored; the whole merged quantity is repriced at this
                 ' dialog's price. Example: 2 in the cart plus 1.5 entered at 10.00 gives 3.5 × 10
                 ' = 35.
-                Dim total As Double = Val(varcant) * Convert.ToDouble(precio.Value)
+                Dim total As Double = Val(varcant) * precio.Value
                 ' Stock is compared with the merged quantity, so repeated adds of one product
                 ' cannot exceed existencias.
                 If varcant <= infoBusca.Rows(0)("existencias") Then

@@ -17,10 +17,8 @@ Public Class departamentoAsigna
 
     Private Sub depa_TextChanged(sender As Object, e As EventArgs) Handles depa.TextChanged
         Using Conexion As Odbc.OdbcConnection = ConnectionHelper.OpenConnection
-            Dim comando As Odbc.OdbcCommand
             Dim cadena As String = depa.Text.ToUpper & "%"
-            Dim text As Object = "Select departamento from departamentos where UPPER(departamento) like ?"
-            comando = New Odbc.OdbcCommand(text, Conexion)
+            Dim comando As New Odbc.OdbcCommand("Select departamento from departamentos where UPPER(departamento) like ?", Conexion)
             ' The pattern gets % on both sides and both sides are upper-cased, so it matches
             ' anywhere in the name, ignoring case: typing "beb" searches "%BEB%". An empty box
             ' gives "%%" and lists every department.

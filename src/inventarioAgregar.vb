@@ -51,7 +51,7 @@ Public Class inventarioAgregar
         ' Quotes are stripped and the code trimmed, so the lookup below and the insert use the
         ' same value; the lookup also trims the stored CLAVE, so padded stored codes still count
         ' as duplicates.
-        claveReemplazar = Trim(clave.Text.ToString.Replace("'", ""))
+        claveReemplazar = Trim(clave.Text.Replace("'", ""))
 
 
         Using cnx As OdbcConnection = OpenConnection()
